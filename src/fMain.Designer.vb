@@ -348,7 +348,7 @@ Partial Class fMain
         Me.Name = "fMain"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.TopMost = True
         Me.TransparencyKey = System.Drawing.SystemColors.Control
         CType(Me.probar, System.ComponentModel.ISupportInitialize).EndInit()
