@@ -68,13 +68,14 @@ Partial Public Class fInfo
             Item.Cursor = Cursors.Hand
             Item.FlatStyle = FlatStyle.Flat
             Item.FlatAppearance.BorderSize = 1
-            ' Drive names look like "C:\", so removing one character at index 2 gives "C:". Drives
-            ' that are not ready keep the parenthesised form.
-            Dim tDrvTxt As String = "(" & mdrv.Name.Remove(2, 1) & ")"
+            ' Drive names look like "C:\", so trimming the trailing backslash gives "C:", and a
+            ' mount point such as "/" keeps its name. Drives that are not ready keep the
+            ' parenthesised form.
+            Dim tDrvTxt As String = "(" & mdrv.Name.TrimEnd("\"c) & ")"
 
             If mdrv.IsReady Then
                 Item.Enabled = True
-                tDrvTxt = mdrv.Name.Remove(2, 1)
+                tDrvTxt = mdrv.Name.TrimEnd("\"c)
                 tDrvTxt = mdrv.VolumeLabel & " (" & tDrvTxt & ")"
 
                 lSize.Text = mdrv.TotalSize
