@@ -4,6 +4,8 @@ Public Class MeterTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         My.MyProject.Forms.fMain = Nothing
+        My.Settings.WarnValue = 80
+        My.Settings.Save()
     End Sub
 
     Private Function GreenOf(ByVal image As Image) As Integer

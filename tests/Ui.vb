@@ -38,18 +38,19 @@ Module Ui
         Return False
     End Function
 
-    ''' <summary>Runs a dialog that a click opens, closes it once it shows, and returns it.</summary>
+    ''' <summary>Runs a dialog that a click opens, closes it a tick after it shows, and returns it.</summary>
     Public Function DialogOpenedBy(ByVal click As Action) As Form
         Dim shown As Form = Nothing
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick, Sub()
-                                    For Each open As Form In Application.OpenForms
-                                        If open.Modal AndAlso open.Visible Then shown = open
-                                    Next
                                     If shown IsNot Nothing Then
                                         closer.Stop()
                                         shown.Close()
+                                        Return
                                     End If
+                                    For Each open As Form In Application.OpenForms
+                                        If open.Modal AndAlso open.Visible Then shown = open
+                                    Next
                                 End Sub
         closer.Start()
         click()
