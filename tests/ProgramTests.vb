@@ -63,10 +63,10 @@ Public Class ProgramTests
             If saved.Contains("First") Then Exit For
             Threading.Thread.Sleep(500)
         Next
-        Threading.Thread.Sleep(2000)
+        Threading.Thread.Sleep(3000)
         Dim left As Integer = CInt(Regex.Match(saved, "name=""Left""[^<]*<value>(-?[0-9]+)").Groups(1).Value)
         For attempt As Integer = 1 To 3
-            XDoTool("mousemove 0 400 sleep 0.3 mousemove " & (left + 10) & " 8 sleep 0.5 click 3 sleep 1 mousemove_relative 4 2 sleep 0.3 key Up Return")
+            XDoTool("key Escape mousemove 0 400 sleep 0.3 mousemove " & (left + 10) & " 8 sleep 0.5 click 3 sleep 1 mousemove_relative 4 2 sleep 0.3 key Up Return")
             If program.WaitForExit(3000) Then Exit For
         Next
         Assert.True(program.HasExited)
