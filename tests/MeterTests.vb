@@ -14,30 +14,30 @@ Public Class MeterTests
 
     <Fact>
     Public Sub FirstStartPlacesTheMeterAndLaterStartsRestoreIt()
-        My.Settings.First = True
-        My.Settings.TextColour = Color.FromArgb(255, 200, 100, 50)
+        My.Settings.Reset()
         My.Settings.TextShow = False
         My.Settings.Opacity = 80
         My.Settings.UpdateSpeed = 500
-        My.Settings.ShowStartInfo = False
         Dim meter As fMain = My.MyProject.Forms.fMain
         meter.Show()
 
         Assert.Equal(CInt(My.Computer.Screen.WorkingArea.Width / 4 * 3 - meter.Width / 2), meter.Left)
         Assert.Equal(0, meter.Top)
-        Assert.False(My.Settings.First)
-        Assert.Equal(meter.Left, My.Settings.Left)
-        Assert.Equal(Color.FromArgb(255, 200, 100, 50), meter.lpres.ForeColor)
+        Assert.Equal(Color.FromArgb(255, 255, 255, 192), meter.lpres.ForeColor)
         Assert.False(meter.lpres.Visible)
         Assert.Equal(0.8, meter.Opacity, 2)
         Assert.Equal(500, meter.tUpdate.Interval)
 
         My.MyProject.Forms.fMain = Nothing
+        My.Settings.Reload()
+        Assert.False(My.Settings.First)
+        Assert.Equal(meter.Left, My.Settings.Left)
         My.Settings.Left = 100
         My.Settings.Top = 50
         meter = My.MyProject.Forms.fMain
         meter.Show()
         Assert.Equal(New Point(100, 50), meter.Location)
+        Assert.Equal(Color.FromArgb(255, 255, 255, 192), meter.lpres.ForeColor)
     End Sub
 
     <Fact>

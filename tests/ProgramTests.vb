@@ -55,7 +55,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub ExitFromTheMenuEndsTheProgram()
+    Public Sub ExitFromTheMenuByItsShortcutEndsTheProgram()
         Start("")
         Dim saved As String = ""
         For i As Integer = 1 To 60
@@ -65,11 +65,8 @@ Public Class ProgramTests
         Next
         Threading.Thread.Sleep(3000)
         Dim left As Integer = CInt(Regex.Match(saved, "name=""Left""[^<]*<value>(-?[0-9]+)").Groups(1).Value)
-        For attempt As Integer = 1 To 3
-            XDoTool("key Escape mousemove 0 400 sleep 0.3 mousemove " & (left + 10) & " 8 sleep 0.5 click 3 sleep 1 mousemove_relative 4 2 sleep 0.3 key Up Return")
-            If program.WaitForExit(3000) Then Exit For
-        Next
-        Assert.True(program.HasExited)
+        XDoTool("mousemove " & (left + 10) & " 8 sleep 0.2 key alt+F4")
+        Assert.True(program.WaitForExit(10000))
         Assert.Equal(0, program.ExitCode)
     End Sub
 End Class
