@@ -41,6 +41,8 @@ Public Class fAbout
                 Else
                     lSize.Text = lSize.Text.Remove(lSize.Text.IndexOf("."), lSize.Text.Length - lSize.Text.IndexOf(".")) & " GB"
                 End If
+            Else
+                lSize.Text = lSize.Text & " GB"
             End If
         End If
         ' The prefix is added last so that every branch gets it.
@@ -59,8 +61,9 @@ Public Class fAbout
     End Sub
 
     Private Sub fAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim b As New Icon(My.Resources.Resources.OK, 3, 3)
+        Dim b As New Icon(My.Resources.Resources.OK, 16, 16)
         bOk.Image = b.ToBitmap
+        b.Dispose()
         lDes.Text = My.Application.Info.Description
         lProduct.Text = ": " & My.Application.Info.ProductName
         lVersion.Text = ": " & My.Application.Info.Version.ToString
@@ -71,18 +74,24 @@ Public Class fAbout
             lSize.Text = Size.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " Bytes"
+            Else
+                lSize.Text = ": " & lSize.Text & " Bytes"
             End If
         ElseIf Size < 1048576 Then
             Size = Size / 1024
             lSize.Text = Size.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " KB"
+            Else
+                lSize.Text = ": " & lSize.Text & " KB"
             End If
         ElseIf Size < 1073741824 Then
             Size = Size / 1048576
             lSize.Text = Size.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " MB"
+            Else
+                lSize.Text = ": " & lSize.Text & " MB"
             End If
         Else
             Size = Size / 1073741824
@@ -93,10 +102,13 @@ Public Class fAbout
                 Else
                     lSize.Text = ": " & lSize.Text.Remove(lSize.Text.IndexOf("."), lSize.Text.Length - lSize.Text.IndexOf(".")) & " GB"
                 End If
+            Else
+                lSize.Text = ": " & lSize.Text & " GB"
             End If
         End If
         Dim i As Icon = Icon.ExtractAssociatedIcon(Application.ExecutablePath)
         pIcon.BackgroundImage = i.ToBitmap()
+        i.Dispose()
     End Sub
 
     ''' <summary>

@@ -288,9 +288,9 @@ Partial Public Class fInfo
     Private Sub tmrTime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTime.Tick
         llocaltime.Text = ": " & My.Computer.Clock.LocalTime.ToLongTimeString
         lGMTtime.Text = ": " & My.Computer.Clock.GmtTime.ToLongTimeString
-        ' TickCount is in milliseconds, so 3,600,000 becomes 60 minutes. The conversion to Short
+        ' TickCount is in milliseconds, so 3,600,000 becomes 60 minutes. The conversion to Long
         ' rounds to the nearest whole minute.
-        Dim iTimeSta As Long = My.Computer.Clock.TickCount / 1000 / 60, sTimeSta As Short = iTimeSta
+        Dim iTimeSta As Long = My.Computer.Clock.TickCount / 1000 / 60, sTimeSta As Long = iTimeSta
         lStartupTime.Text = ": " & sTimeSta.ToString & " minutes"
         lTimeZone.Text = ": " & TimeZone.CurrentTimeZone.StandardName
     End Sub

@@ -77,18 +77,24 @@ Public Class fMain
             ' which is cut to "1.464" and shown as "1.464 KB".
             If lsize.Text.Length > 5 Then
                 lsize.Text = lsize.Text.Remove(5, lsize.Text.Length - 5) + " Bytes"
+            Else
+                lsize.Text = lsize.Text + " Bytes"
             End If
         ElseIf ms < 1048576 Then
             ms = ms / 1024
             lsize.Text = ms.ToString
             If lsize.Text.Length > 5 Then
                 lsize.Text = lsize.Text.Remove(5, lsize.Text.Length - 5) + " KB"
+            Else
+                lsize.Text = lsize.Text + " KB"
             End If
         ElseIf ms < 1073741824 Then
             ms = ms / 1048576
             lsize.Text = ms.ToString
             If lsize.Text.Length > 5 Then
                 lsize.Text = lsize.Text.Remove(5, lsize.Text.Length - 5) + " MB"
+            Else
+                lsize.Text = lsize.Text + " MB"
             End If
         Else
             ms = ms / 1073741824
@@ -102,6 +108,8 @@ Public Class fMain
                 Else
                     lsize.Text = lsize.Text.Remove(lsize.Text.IndexOf("."), lsize.Text.Length - lsize.Text.IndexOf(".")) + " GB"
                 End If
+            Else
+                lsize.Text = lsize.Text + " GB"
             End If
         End If
     End Sub

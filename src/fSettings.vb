@@ -44,7 +44,7 @@ Public Class fSettings
     End Sub
 
     Private Sub fSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim icSave As New Icon(My.Resources.Save, 3, 3)
+        Dim icSave As New Icon(My.Resources.Save, 16, 16)
         bSave.Image = icSave.ToBitmap
 
         Dim icHelp As New Icon(My.Resources.Help, 16, 16)

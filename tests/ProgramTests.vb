@@ -24,8 +24,11 @@ Public Class ProgramTests
         If Directory.Exists(settings) Then Directory.Delete(settings, True)
     End Sub
 
-    Private Sub Start(ByVal arguments As String)
+    ''' <summary>A clock offset in seconds starts the program in a time namespace of its own whose
+    ''' clock, and so the time since start, is that much later.</summary>
+    Private Sub Start(ByVal arguments As String, Optional ByVal clockOffset As Integer = 0)
         Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DorvoTix.exe") & """ " & arguments)
+        If clockOffset > 0 Then start = New ProcessStartInfo("unshare", "-r -T --monotonic " & clockOffset & " mono " & start.Arguments)
         start.UseShellExecute = False
         start.EnvironmentVariables("DISPLAY") = display
         start.EnvironmentVariables("XDG_DATA_HOME") = settings
@@ -52,6 +55,21 @@ Public Class ProgramTests
             Threading.Thread.Sleep(500)
         Next
         Assert.NotEmpty(found)
+    End Sub
+
+    <Fact>
+    Public Sub InformationWindowCountsTheMinutesSinceStartPastTwentyThreeDays()
+        ' 2,000,000 s is 33,333 minutes, more than a Short holds.
+        Start("/info", 2000000)
+        Dim found As String = ""
+        For i As Integer = 1 To 60
+            found = XDoTool("search --name ""^Information : DorvoTix$""")
+            If found <> "" Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.NotEmpty(found)
+        Threading.Thread.Sleep(3000)
+        Assert.False(program.HasExited)
     End Sub
 
     <Fact>
