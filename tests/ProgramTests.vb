@@ -45,29 +45,28 @@ Public Class ProgramTests
         End Using
     End Function
 
-    <Fact>
-    Public Sub InfoOnTheCommandLineOpensTheInformationWindow()
-        Start("/info")
+    ''' <summary>Waits for the Information window and returns its id, or "" when none opens.</summary>
+    Private Function InformationWindow() As String
         Dim found As String = ""
         For i As Integer = 1 To 60
             found = XDoTool("search --name ""^Information : DorvoTix$""")
             If found <> "" Then Exit For
             Threading.Thread.Sleep(500)
         Next
-        Assert.NotEmpty(found)
+        Return found
+    End Function
+
+    <Fact>
+    Public Sub InfoOnTheCommandLineOpensTheInformationWindow()
+        Start("/info")
+        Assert.NotEmpty(InformationWindow())
     End Sub
 
     <Fact>
     Public Sub InformationWindowCountsTheMinutesSinceStartPastTwentyThreeDays()
         ' 2,000,000 s is 33,333 minutes, more than a Short holds.
         Start("/info", 2000000)
-        Dim found As String = ""
-        For i As Integer = 1 To 60
-            found = XDoTool("search --name ""^Information : DorvoTix$""")
-            If found <> "" Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        Assert.NotEmpty(found)
+        Assert.NotEmpty(InformationWindow())
         Threading.Thread.Sleep(3000)
         Assert.False(program.HasExited)
     End Sub
