@@ -36,7 +36,7 @@ Partial Public Class fInfo
         bRefresh_Click(sender, e)
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fInfo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' The press point is kept in X.Text and Y.Text until release, and disabling sys marks a
         ' drag in progress.
         X.Text = e.Location.X
@@ -45,7 +45,7 @@ Partial Public Class fInfo
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fInfo_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' The window moves only for a drag that began with a press on this form, and it moves once
         ' on release rather than following the pointer.
         If sys.Enabled = False Then

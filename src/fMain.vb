@@ -217,11 +217,11 @@ Public Class fMain
     End Sub
 
     'opens site
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUpdate.Click
+    Private Sub MenuUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUpdate.Click
         Process.Start("http://updates.example/performance.php")
     End Sub
     'open about window, modally here
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
+    Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
         fAbout.Dispose()
         fAbout.ShowDialog()
     End Sub
@@ -323,7 +323,7 @@ Public Class fMain
         End If
     End Sub
     'if the help files are there, shows help
-    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHelp.Click
+    Private Sub MenuHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHelp.Click
         ' The path is relative to the start folder. If the file is absent, nothing happens.
         If My.Computer.FileSystem.FileExists(currPath + "\Help Desk\Help.exe") Then
             Shell(currPath + "\Help Desk\Help.exe /Start")

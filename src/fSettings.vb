@@ -67,7 +67,7 @@ Public Class fSettings
     ''' Dragging the borderless window: the press point is kept in the hidden X and Y boxes, and a
     ''' disabled sys button marks a drag in progress.
     ''' </summary>
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fSettings_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
 
@@ -79,7 +79,7 @@ Public Class fSettings
     ''' The window moves once, on release, by the pointer offset. Pressed at (10,5) and released at
     ''' (40,25), it moves 30 right and 20 down.
     ''' </summary>
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fSettings_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If Not (sys.Enabled) Then
             Me.Cursor = Cursors.Arrow
             Me.Left = Me.Left + (e.Location.X - X.Text)
