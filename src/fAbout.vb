@@ -61,7 +61,7 @@ Public Class fAbout
     End Sub
 
     Private Sub fAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim b As New Icon(My.Resources.Resources.OK, 16, 16)
+        Dim b As New Icon(My.Resources.OK, 16, 16)
         bOk.Image = b.ToBitmap
         b.Dispose()
         lDes.Text = My.Application.Info.Description

@@ -24,9 +24,7 @@ Partial Public Class fInfo
         bSize_Click(sender, e)
         lRAMFull.Text = ": " & lSize.Text
 
-        Dim CPUCount As Integer = 0
-
-        CPUCount = Environment.ProcessorCount
+        Dim CPUCount As Integer = Environment.ProcessorCount
 
         If CPUCount = 1 Then
             lCPUs.Text = ": 1 CPU"
@@ -163,9 +161,8 @@ Partial Public Class fInfo
         ' ProHardBack.Width.
         ProHard.Width = CInt(ProHardBack.Width / dHardTotal * (dHardTotal - dHardFree))
         ' sFree is the used percentage, not the free one, rounded to a whole number by CLng. With
-        ' 500 GB total and 100 GB free it is 80. dFree carries that whole number, so lPreHard
-        ' shows no decimals.
-        Dim sFree As Long = CLng(100 / dHardTotal * (dHardTotal - dHardFree)), dFree As Double = sFree
+        ' 500 GB total and 100 GB free it is 80, so lPreHard shows no decimals.
+        Dim sFree As Long = CLng(100 / dHardTotal * (dHardTotal - dHardFree))
 
         ' Over the nmRed limit the whole-disk bar turns red. Otherwise both its colour and its
         ' image are reset to green.
@@ -177,7 +174,7 @@ Partial Public Class fInfo
             ProHard.BackgroundImage = My.Resources.GreenBack
         End If
 
-        lPreHard.Text = dFree.ToString & "%"
+        lPreHard.Text = sFree.ToString & "%"
         lCDs.Text = ": " & iPartiCDrom.ToString
         lRems.Text = ": " & iPartiRemovable.ToString
 
@@ -188,9 +185,9 @@ Partial Public Class fInfo
         lResolution.Text = ": " & System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width.ToString & " by " & System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height.ToString & " poxels"
         ' The width label shows the pixel count divided by 28, rounded to a whole number. For
         ' example, 1920 / 28 = 68.57 gives 69.
-        Dim iWidthScr As Int64 = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width / 28, sWidthScreen As Short = iWidthScr
+        Dim iWidthScr As Int64 = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width / 28
         lsWidth.Text = ": " & iWidthScr.ToString & " cm"
-        Dim iHeightScr As Int64 = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height / 28, sHeightScreen As Short = iHeightScr
+        Dim iHeightScr As Int64 = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height / 28
         lsHEight.Text = ": " & iHeightScr.ToString & " cm"
         lClrQlty.Text = ": " & System.Windows.Forms.Screen.PrimaryScreen.BitsPerPixel.ToString & " bits per pixel"
 
@@ -290,8 +287,8 @@ Partial Public Class fInfo
         lGMTtime.Text = ": " & My.Computer.Clock.GmtTime.ToLongTimeString
         ' TickCount is in milliseconds, so 3,600,000 becomes 60 minutes. The conversion to Long
         ' rounds to the nearest whole minute.
-        Dim iTimeSta As Long = My.Computer.Clock.TickCount / 1000 / 60, sTimeSta As Long = iTimeSta
-        lStartupTime.Text = ": " & sTimeSta.ToString & " minutes"
+        Dim iTimeSta As Long = My.Computer.Clock.TickCount / 1000 / 60
+        lStartupTime.Text = ": " & iTimeSta.ToString & " minutes"
         lTimeZone.Text = ": " & TimeZone.CurrentTimeZone.StandardName
     End Sub
 
